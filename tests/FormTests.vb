@@ -233,4 +233,22 @@ Public Class FormTests
         Assert.Contains("Version 1.05" & vbCrLf & "March 7, 2005", strMessage)
     End Sub
 
+    <Fact>
+    Public Sub HelpIsEnabledOnlyWhenTheHelpFileIsInTheCurrentDirectory()
+        Dim strStart = Environment.CurrentDirectory
+        Dim strEmpty = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Try
+            ' The build copies the help file beside the program, and on beside the tests.
+            For Each strFolder In {AppDomain.CurrentDomain.BaseDirectory, strEmpty}
+                Environment.CurrentDirectory = strFolder
+                Using frmGame As New QuadraticBingo.frmQuadraticBingo()
+                    frmGame.Show()
+                    Assert.Equal(strFolder <> strEmpty, frmGame.Controls.Find("btnHelp", True)(0).Enabled)
+                End Using
+            Next
+        Finally
+            Environment.CurrentDirectory = strStart
+            IO.Directory.Delete(strEmpty)
+        End Try
+    End Sub
 End Class
