@@ -85,7 +85,8 @@ Public Class FormTests
     End Function
 
     Private Function RedPositions() As Integer()
-        Return Enumerable.Range(0, 16).Where(Function(i) Squares()(i).ForeColor = Drawing.Color.Red).ToArray()
+        Dim btnSquares = Squares()
+        Return Enumerable.Range(0, 16).Where(Function(i) btnSquares(i).ForeColor = Drawing.Color.Red).ToArray()
     End Function
 
     ''' <summary>
