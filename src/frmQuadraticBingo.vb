@@ -42,7 +42,7 @@ Public Class frmQuadraticBingo
     Dim mintNumberFactorsChosen As Integer
     Dim mintFirstFactor As Integer
     Dim mintSecondFactor As Integer
-    Dim mintLocalPlayer As Integer
+    Dim mintCurrentPlayer As Integer
     Dim mblnGameOver As Boolean
     Dim mstrDate As String = "March 7, 2005"
     Dim mstrVersion As String = "1.05"
@@ -97,21 +97,21 @@ Public Class frmQuadraticBingo
         Else  'If it is, then mark the current player's symbol on the board.
             ' Player 0 is X and player 1 is O. The stored claim is the player plus one, so that 0
             ' can mean free.
-            If mintLocalPlayer = 0 Then
+            If mintCurrentPlayer = 0 Then
                 CType(sender, Button).Text = "XXXXXXX"
             Else
                 CType(sender, Button).Text = "OOOOOOO"
             End If
 
             'Record who claimed the button.
-            mintUsed(intPosition) = mintLocalPlayer + 1
+            mintUsed(intPosition) = mintCurrentPlayer + 1
             ' check_win reads only the row-and-column copy, while this handler tests the position
             ' copy, so both must be set before check_win runs.
-            mintUsed_row_column(intPosition \ 4, intPosition Mod 4) = mintLocalPlayer + 1
+            mintUsed_row_column(intPosition \ 4, intPosition Mod 4) = mintCurrentPlayer + 1
 
             'Check to see if the user won.
             If check_win() = True Then
-                If mintLocalPlayer = 0 Then
+                If mintCurrentPlayer = 0 Then
                     strTemp = "Well done. X wins."
                 Else
                     strTemp = "Well done. O wins."
@@ -127,8 +127,8 @@ Public Class frmQuadraticBingo
         End If
 
         'Toggle the current player
-        mintLocalPlayer = 1 - mintLocalPlayer
-        show_player(mintLocalPlayer)
+        mintCurrentPlayer = 1 - mintCurrentPlayer
+        show_player(mintCurrentPlayer)
 
         'Enable and disable the proper buttons
         Disable_Buttons()
@@ -168,8 +168,8 @@ Public Class frmQuadraticBingo
         show_board()
 
         'Player X strarts the game.
-        mintLocalPlayer = 0
-        show_player(mintLocalPlayer)
+        mintCurrentPlayer = 0
+        show_player(mintCurrentPlayer)
 
         'Permit user to choose 2 buttons again.
         mblnFirstTime = True
@@ -353,13 +353,13 @@ Public Class frmQuadraticBingo
         HelpProvider1.HelpNamespace = strCD & "\" & HelpProvider1.HelpNamespace
 
         'Player X starts the game.
-        mintLocalPlayer = 0
+        mintCurrentPlayer = 0
 
         Initialize()
         init_used()
         init_board()
         show_board()
-        show_player(mintLocalPlayer)
+        show_player(mintCurrentPlayer)
 
         'The user is permitted to choose the two factors.
         mblnFirstTime = True
@@ -514,7 +514,7 @@ Public Class frmQuadraticBingo
         ' Three claims multiply to 1 only if all are X and to 8 only if all are O. A free square
         ' makes the product 0, and a mix makes it 2 or 4. Only the current player's lines are
         ' tested.
-        If mintLocalPlayer = 0 Then
+        If mintCurrentPlayer = 0 Then
             intCount = 1
         Else
             intCount = 8
