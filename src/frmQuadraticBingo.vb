@@ -220,24 +220,24 @@ Public Class frmQuadraticBingo
     ''' Takes a factor button number 1..7. Any other value, including 0 for no factor, changes
     ''' nothing.
     ''' </summary>
-    Private Sub Disable_Button(ByVal first As Integer)
-        If first = 1 Then btnFactor1.Enabled = False
-        If first = 2 Then btnFactor2.Enabled = False
-        If first = 3 Then btnFactor3.Enabled = False
-        If first = 4 Then btnFactor4.Enabled = False
-        If first = 5 Then btnFactor5.Enabled = False
-        If first = 6 Then btnFactor6.Enabled = False
-        If first = 7 Then btnFactor7.Enabled = False
+    Private Sub Disable_Button(ByVal factor As Integer)
+        If factor = 1 Then btnFactor1.Enabled = False
+        If factor = 2 Then btnFactor2.Enabled = False
+        If factor = 3 Then btnFactor3.Enabled = False
+        If factor = 4 Then btnFactor4.Enabled = False
+        If factor = 5 Then btnFactor5.Enabled = False
+        If factor = 6 Then btnFactor6.Enabled = False
+        If factor = 7 Then btnFactor7.Enabled = False
     End Sub
 
-    Private Sub Enable_Button(ByVal first As Integer)
-        If first = 1 Then btnFactor1.Enabled = True
-        If first = 2 Then btnFactor2.Enabled = True
-        If first = 3 Then btnFactor3.Enabled = True
-        If first = 4 Then btnFactor4.Enabled = True
-        If first = 5 Then btnFactor5.Enabled = True
-        If first = 6 Then btnFactor6.Enabled = True
-        If first = 7 Then btnFactor7.Enabled = True
+    Private Sub Enable_Button(ByVal factor As Integer)
+        If factor = 1 Then btnFactor1.Enabled = True
+        If factor = 2 Then btnFactor2.Enabled = True
+        If factor = 3 Then btnFactor3.Enabled = True
+        If factor = 4 Then btnFactor4.Enabled = True
+        If factor = 5 Then btnFactor5.Enabled = True
+        If factor = 6 Then btnFactor6.Enabled = True
+        If factor = 7 Then btnFactor7.Enabled = True
     End Sub
 
 #Region " btnFactor1 "
@@ -247,8 +247,8 @@ Public Class frmQuadraticBingo
     ''' That is why two buttons read "x - 3": it lets (x - 3)² be chosen.
     ''' </summary>
     Private Sub btnFactor1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFactor2.Click, btnFactor3.Click, btnFactor4.Click, btnFactor5.Click, btnFactor6.Click, btnFactor7.Click, btnFactor1.Click
-        Dim temp_0 As Integer
-        Dim temp_1 As Integer       'The two factors that are to be selected at any given time.
+        Dim intPreviousFirstFactor As Integer
+        Dim intPreviousSecondFactor As Integer   'The two factors that the previous turn used.
         Dim strTemp As String
 
         If mblnGameOver = True Then
@@ -266,15 +266,15 @@ Public Class frmQuadraticBingo
         ' point. This block enables every other factor and disables those two, so the second pick
         ' cannot repeat either previous factor.
         If mblnFirstTime = False Then
-            temp_0 = mintFirstFactor
-            temp_1 = mintSecondFactor
+            intPreviousFirstFactor = mintFirstFactor
+            intPreviousSecondFactor = mintSecondFactor
             mintFirstFactor = 0
             mintSecondFactor = 0
             mblnFirstTime = True
 
             Enable_Buttons()
-            Disable_Button(temp_0)
-            Disable_Button(temp_1)
+            Disable_Button(intPreviousFirstFactor)
+            Disable_Button(intPreviousSecondFactor)
         End If
 
         strTemp = CType(sender, Button).Name
