@@ -313,8 +313,7 @@ Public Class frmQuadraticBingo
 
 #Region " btnAbout "
     Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click
-        Dim Temp As Integer = 169
-        Dim C As Char = System.Convert.ToChar(Temp)
+        Dim C As Char = System.Convert.ToChar(169)
         ShowMessage("Quadratic Bingo" & vbCrLf & "Copyright " & C.ToString & " 1989-2005" & vbCrLf & "Jordan Sample" & vbCrLf & "Department of Mathematics," & vbCrLf & "Example University," & vbCrLf & "Sampletown, 00000" & vbCrLf & vbCrLf & "Version " & mstrVersion & vbCrLf & mstrDate)
     End Sub
 #End Region
@@ -495,7 +494,7 @@ Public Class frmQuadraticBingo
 
         ' Each index is a single digit. For example, buttons 4 and 3 give 3 and 2, which are
         ' swapped to give "23".
-        product = CType(first, String) & CType(second, String)
+        product = first & second
 
         If product = mstrBoardProducts(guess) Then
             Return True
