@@ -53,7 +53,7 @@ Public Class frmQuadraticBingo
 
 #Region " Buttons "
 
-#Region " btnSquare3_3 "
+#Region " btnSquare0_0 "
     ''' <summary>
     ''' One handler serves all 16 squares. It relies on the designer names ending in "R_C", with a
     ''' single-digit row and column.
