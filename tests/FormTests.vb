@@ -128,7 +128,8 @@ Public Class FormTests
     ''' other player guessing wrong in between. Returns the last message.
     ''' </summary>
     Private Function Win(ByVal intLine As Integer(), ByVal blnX As Boolean) As String
-        Dim btnSpare = Squares().Where(Function(s, i) Not intLine.Contains(i)).First()
+        Dim btnSquares = Squares()
+        Dim btnSpare = btnSquares.Where(Function(s, i) Not intLine.Contains(i)).First()
         Dim btnTurns As New List(Of Button)
         Dim blnClaims As New List(Of Boolean)
         For Each intPosition In intLine
@@ -136,7 +137,7 @@ Public Class FormTests
                 btnTurns.Add(btnSpare)
                 blnClaims.Add(False)
             End If
-            btnTurns.Add(Squares()(intPosition))
+            btnTurns.Add(btnSquares(intPosition))
             blnClaims.Add(True)
         Next
         Dim strMessage As String = Nothing
